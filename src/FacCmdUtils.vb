@@ -10,6 +10,7 @@ Public Module FacCmdUtils
     ''' This runs the 3D face command: select faces, choose an option, then apply that option inside
     ''' a single transaction on the active document.
     ''' </summary>
+    <Teigha.Runtime.CommandMethod("FaceCmds")>
     Public Sub FaceCmds()
 
         Call SupExtEditor.SetCommandHelp(SupExtEditor.ActEdt, "")
