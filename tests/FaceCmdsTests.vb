@@ -34,12 +34,12 @@ Public Class FaceCmdsTests
     <Fact>
     Public Sub DirectionReversesOnlyTheFacesThatDiffer()
         Dim Ses As Session = Drawn(Square, Session.Face("2,0", "2,2", "4,0"))
-        Dim Before As List(Of Point3d()) = Ses.Ents(Of Face).Select(AddressOf Session.Vertices).ToList
+        Dim Before As List(Of List(Of Point3d)) = Ses.Ents(Of Face).Select(AddressOf SupExtFace.Points).ToList
         Ses.Enter("FaceCmds", "ALL", "Direction", "w")
         Dim After As List(Of Face) = Ses.Ents(Of Face)()
         Assert.True(After.All(AddressOf SupExtFace.IsClockwise))
-        Assert.Equal(Before(0).Reverse, Session.Vertices(After(0)))
-        Assert.Equal(Before(1), Session.Vertices(After(1)))
+        Assert.Equal(Enumerable.Reverse(Before(0)), SupExtFace.Points(After(0)))
+        Assert.Equal(Before(1), SupExtFace.Points(After(1)))
     End Sub
 
     <Fact>
@@ -61,7 +61,7 @@ Public Class FaceCmdsTests
     Public Sub ElevationFlattenPutsEveryVertexAtTheElevation()
         Dim Ses As Session = Drawn(Session.Face("0,0,1", "2,0,3", "2,2,5"), Tri)
         Ses.Enter("FaceCmds", "ALL", "Elevation", "Flatten", "7.5")
-        Assert.True(Ses.Ents(Of Face).SelectMany(AddressOf Session.Vertices).All(Function(Pnt) Pnt.Z = 7.5))
+        Assert.True(Ses.Ents(Of Face).SelectMany(AddressOf SupExtFace.Points).All(Function(Pnt) Pnt.Z = 7.5))
     End Sub
 
     <Fact>
@@ -69,7 +69,7 @@ Public Class FaceCmdsTests
         Dim Ses As Session = Drawn(Session.Face("0,0,1", "2,0,3", "2,2,5"))
         Ses.Enter("FaceCmds", "ALL", "e", "e", "-1.5")
         Assert.Equal({New Point3d(0, 0, -0.5), New Point3d(2, 0, 1.5), New Point3d(2, 2, 3.5), New Point3d(2, 2, 3.5)},
-                     Session.Vertices(Ses.Ents(Of Face).Single))
+                     SupExtFace.Points(Ses.Ents(Of Face).Single))
     End Sub
 
     <Fact>
@@ -103,7 +103,7 @@ Public Class FaceCmdsTests
         Assert.Equal(1, Fcs(1).ColorIndex)
         Assert.Equal(256, Fcs(2).ColorIndex)
         Assert.Equal(Dbs.Clayer, Fcs(2).LayerId)
-        Assert.Equal({New Point3d(2, 0, -2), New Point3d(4, 0, -2), New Point3d(2, 2, -2), New Point3d(2, 2, -2)}, Session.Vertices(Fcs(2)))
+        Assert.Equal({New Point3d(2, 0, -2), New Point3d(4, 0, -2), New Point3d(2, 2, -2), New Point3d(2, 2, -2)}, SupExtFace.Points(Fcs(2)))
     End Sub
 
     <Fact>
@@ -112,7 +112,7 @@ Public Class FaceCmdsTests
         Ses.Enter("FaceCmds", "ALL", "Point", "2.1,0.1", "0.5")
         Dim Fcs As List(Of Face) = Ses.Ents(Of Face)()
         Dim Pick As New Point3d(2.1, 0.1, 0)
-        Assert.Equal({New Point3d(0, 0, 0), Pick, New Point3d(2, 2, 0), New Point3d(0, 2, 0)}, Session.Vertices(Fcs(0)))
+        Assert.Equal({New Point3d(0, 0, 0), Pick, New Point3d(2, 2, 0), New Point3d(0, 2, 0)}, SupExtFace.Points(Fcs(0)))
         Assert.Equal(Pick, Fcs(1).GetVertexAt(0))
         ' Within the radius in plan, but not in space.
         Assert.Equal(New Point3d(2, 0, 5), Fcs(2).GetVertexAt(0))

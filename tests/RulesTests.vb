@@ -39,7 +39,7 @@ Public Class RulesTests
         Assert.False(SupExtFace.IsClockwise(Fac))
         SupExtFace.Reverse(Fac)
         Assert.True(SupExtFace.IsClockwise(Fac))
-        Assert.Equal({P(0, 2), P(2, 2), P(2, 0), P(0, 0)}, Session.Vertices(Fac))
+        Assert.Equal({P(0, 2), P(2, 2), P(2, 0), P(0, 0)}, SupExtFace.Points(Fac))
         ' The hidden edge from (0,0) to (2,0) now runs from vertex 2 to vertex 3.
         Assert.Equal({True, True, False, True}, Edges(Fac))
     End Sub
@@ -53,8 +53,8 @@ Public Class RulesTests
 
         Dim Quads As List(Of Face) = SupExtFace.SubDivide(New Face(P(0, 0), P(4, 0), P(4, 2), P(0, 2), True, True, True, True), 2)
         Assert.Equal(4, Quads.Count)
-        Assert.Equal({P(0, 0), P(2, 0), P(2, 1), P(0, 1)}, Session.Vertices(Quads(0)))
-        Assert.Equal({P(2, 1), P(4, 1), P(4, 2), P(2, 2)}, Session.Vertices(Quads(3)))
+        Assert.Equal({P(0, 0), P(2, 0), P(2, 1), P(0, 1)}, SupExtFace.Points(Quads(0)))
+        Assert.Equal({P(2, 1), P(4, 1), P(4, 2), P(2, 2)}, SupExtFace.Points(Quads(3)))
     End Sub
 
     <Fact>

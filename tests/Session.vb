@@ -47,8 +47,4 @@ Friend Class Session
                 Select(Function(Id) Tx.GetObject(Id, OpenMode.ForRead)).OfType(Of T).ToList
         End Using
     End Function
-
-    Public Shared Function Vertices(Fac As Face) As Point3d()
-        Return Enumerable.Range(0, 4).Select(Function(Idx) Fac.GetVertexAt(Idx)).ToArray
-    End Function
 End Class
