@@ -37,19 +37,17 @@ Public Class Triangle
     End Property
 
     ''' <summary>
-    ''' The elevation of the triangle's plane at the point's X and Y; Double.MinValue where the point
-    ''' lies outside the triangle in plan, or the triangle has no area in plan.
+    ''' The elevation of the triangle's plane at the point's X and Y, inside the triangle or not;
+    ''' Double.MinValue where the triangle has no area in plan, as a vertical plane gives no elevation.
     ''' </summary>
     Default Public ReadOnly Property Item(Pnt As Point3d) As Double
         Get
             Dim Tot As Double = Cross(P1, P2, P3)
             If Tot = 0 Then Return Double.MinValue
-            ' The point's weights of the three vertices: all of them are 0 to 1 inside the triangle.
+            ' The point's weights of the three vertices, which also hold outside the triangle.
             Dim W1 As Double = Cross(Pnt, P2, P3) / Tot
             Dim W2 As Double = Cross(P1, Pnt, P3) / Tot
             Dim W3 As Double = 1 - W1 - W2
-            Const Tol As Double = 0.000000001
-            If W1 < -Tol OrElse W2 < -Tol OrElse W3 < -Tol Then Return Double.MinValue
             Return W1 * P1.Z + W2 * P2.Z + W3 * P3.Z
         End Get
     End Property

@@ -74,9 +74,10 @@ Public Class FaceCmdsTests
 
     <Fact>
     Public Sub LocationAddsAPointAtTheFaceElevationUnderEachPickInsideAFace()
-        Dim Ses As Session = Drawn(Session.Face("0,0,0", "4,0,4", "0,4,0"))
-        Ses.Enter("FaceCmds", "ALL", "Location", "1,1", "5,5", "")
-        Assert.Equal(New Point3d(1, 1, 1), Ses.Ents(Of DBPoint).Single.Position)
+        ' A four-sided face on the plane z = y; one pick in each half of it, and one outside.
+        Dim Ses As Session = Drawn(Session.Face("0,0,0", "4,0,0", "4,4,4", "0,4,4"))
+        Ses.Enter("FaceCmds", "ALL", "Location", "3,1", "1,3", "5,5", "")
+        Assert.Equal({New Point3d(3, 1, 1), New Point3d(1, 3, 3)}, Ses.Ents(Of DBPoint).Select(Function(Pnt) Pnt.Position))
     End Sub
 
     <Fact>

@@ -13,12 +13,11 @@ Public Class RulesTests
     End Function
 
     <Fact>
-    Public Sub TriangleGivesThePlaneElevationInsideAndMinValueOutside()
+    Public Sub TriangleGivesThePlaneElevationAndMinValueWhenVertical()
         ' The plane is z = 1 + x.
         Dim Tri As New Triangle(P(0, 0, 1), P(4, 0, 5), P(0, 4, 1))
         Assert.Equal(2.5, Tri(P(1.5, 1, 99)), 9)
         Assert.Equal(3, Tri(P(2, 2)), 9)
-        Assert.Equal(Double.MinValue, Tri(P(3, 3)))
         ' A vertical triangle covers no area in plan.
         Dim Vert As New Triangle(P(0, 0), P(1, 1, 5), P(2, 2))
         Assert.Equal(Double.MinValue, Vert(P(1, 1)))
