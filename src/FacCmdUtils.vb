@@ -74,23 +74,26 @@ Public Module FacCmdUtils
                             If Plin.Area > 0 Then Call Lnk.Add(Plin)
                         Next
 
-                        Dim Rcol As DBObjectCollection = Region.CreateFromCurves(Lnk)
-                        Using Rgn As Region = Rcol(0)
-                            ' Every region after the first is united into the first and then
-                            ' disposed, so Rgn ends up holding the whole merged outline.
-                            For ptr As Integer = 1 To Rcol.Count - 1
-                                Call Rgn.BooleanOperation(BooleanOperationType.BoolUnite, Rcol(ptr))
-                                Rcol(ptr).Dispose()
-                            Next
+                        ' Where no face covers any area there is no region, and nothing to outline.
+                        If Lnk.Count > 0 Then
+                            Dim Rcol As DBObjectCollection = Region.CreateFromCurves(Lnk)
+                            Using Rgn As Region = Rcol(0)
+                                ' Every region after the first is united into the first and then
+                                ' disposed, so Rgn ends up holding the whole merged outline.
+                                For ptr As Integer = 1 To Rcol.Count - 1
+                                    Call Rgn.BooleanOperation(BooleanOperationType.BoolUnite, Rcol(ptr))
+                                    Rcol(ptr).Dispose()
+                                Next
 
-                            ' Polylines must be read from Rgn inside the Using block, before Rgn
-                            ' is disposed.
-                            Dim Pcol As DBObjectCollection = SupExtRegion.ToPolylines(Rgn)
-                            For Each Plin As DBObject In Pcol
-                                Call SupExtEditor.ActSpc.AppendEntity(Plin)
-                                Call Tx.AddNewlyCreatedDBObject(Plin, True)
-                            Next
-                        End Using
+                                ' Polylines must be read from Rgn inside the Using block, before Rgn
+                                ' is disposed.
+                                Dim Pcol As DBObjectCollection = SupExtRegion.ToPolylines(Rgn)
+                                For Each Plin As DBObject In Pcol
+                                    Call SupExtEditor.ActSpc.AppendEntity(Plin)
+                                    Call Tx.AddNewlyCreatedDBObject(Plin, True)
+                                Next
+                            End Using
+                        End If
 
                         ' These polylines were only input for the regions and were never added to
                         ' the database, so they are disposed here.

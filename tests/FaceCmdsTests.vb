@@ -29,6 +29,9 @@ Public Class FaceCmdsTests
         Dim Plins As List(Of Polyline) = Ses.Ents(Of Polyline)()
         Assert.Equal({0.5, 6.0}, Plins.Select(Function(Plin) Plin.Area).OrderBy(Function(Area) Area))
         Assert.True(Plins.All(Function(Plin) Plin.Closed))
+        ' A face with no area in plan leaves nothing to outline, and the option still ends.
+        Dim Out As String = Drawn(Session.Face("0,0,0", "2,0,0", "2,0,3")).Enter("FaceCmds", "ALL", "Boundaries")
+        Assert.Matches("Forming Polylines \.\.\. [0-9.]+ Seconds", Out)
     End Sub
 
     <Fact>
