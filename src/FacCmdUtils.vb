@@ -114,7 +114,7 @@ Public Module FacCmdUtils
 
                             ' StringResult holds the keyword as declared, so this case-sensitive
                             ' comparison matches the "clockWise" spelling.
-                            Dim CwRr As Boolean = IIf(DirRst.StringResult = "clockWise", True, False)
+                            Dim CwRr As Boolean = DirRst.StringResult = "clockWise"
                             For Each IdFace In Iddc
                                 Dim Fac As Face = IdFace.GetObject(OpenMode.ForRead)
                                 ' Only faces whose winding differs from the requested one are
@@ -231,7 +231,7 @@ Public Module FacCmdUtils
                                         Dim DifVtr As New Vector3d(0, 0, ElvPmt.Value)
                                         For Each IdFace In Iddc
                                             Dim Fac As Face = IdFace.GetObject(OpenMode.ForWrite)
-                                            CType(Fac, Entity).TransformBy(Matrix3d.Displacement(DifVtr))
+                                            Fac.TransformBy(Matrix3d.Displacement(DifVtr))
                                         Next
                                     End If
                                 End If
@@ -262,7 +262,6 @@ Public Module FacCmdUtils
                                     If Elev > Double.MinValue Then
                                         Call SupExtBlockRec.AddPoint(Btr, New Point3d(PntPmt.Value.X, PntPmt.Value.Y, Elev))
                                     End If
-                                    Trin = Nothing
                                     Exit For
                                 End If
                             Next
@@ -350,7 +349,7 @@ Public Module FacCmdUtils
                         End If
 
                     Case "STATS"
-                        Dim DicOut As New List(Of Triangle)
+                        Dim TriLst As New List(Of Triangle)
                         For Each IdFace In Iddc
                             Dim Fac As Face = IdFace.GetObject(OpenMode.ForRead)
                             Dim Allpt As rtnPoint = SupExtFace.Points(Fac)
@@ -359,14 +358,14 @@ Public Module FacCmdUtils
                             ' is split along the 0-2 diagonal, so vertices A,B,C,D give triangles
                             ' ABC and ACD.
                             If Uniq.Count = 3 Then
-                                DicOut.Add(New Triangle(Uniq))
+                                TriLst.Add(New Triangle(Uniq))
                             Else
-                                DicOut.Add(New Triangle(Allpt(0), Allpt(1), Allpt(2)))
-                                DicOut.Add(New Triangle(Allpt(0), Allpt(2), Allpt(3)))
+                                TriLst.Add(New Triangle(Allpt(0), Allpt(1), Allpt(2)))
+                                TriLst.Add(New Triangle(Allpt(0), Allpt(2), Allpt(3)))
                             End If
                         Next
 
-                        Dim Dic As Dictionary(Of String, String) = TriangleList.Statistics(DicOut)
+                        Dim Dic As Dictionary(Of String, String) = TriangleList.Statistics(TriLst)
 
                         Using Grd As New Windows.Forms.DataGridView
                             Call SupExtDataGrid.FillFromDictionary(Grd, Dic)
